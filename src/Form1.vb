@@ -25,12 +25,12 @@ Public Class Form1
             ' Once the bar is full, the borderless form grows 1 px per tick from 66 to 115,
             ' uncovering Button1.
             Me.Height = Me.Height + 1
-            PictureBox2.Width = "704"
+            PictureBox2.Width = 704
         End If
         If Me.Height > 115 Then
-            Me.Height = "115"
+            Me.Height = 115
         End If
-        If Me.Height = "115" Then
+        If Me.Height = 115 Then
             Button1.Visible = True
         End If
     End Sub

@@ -21,7 +21,7 @@ Public Class Form2
         Button8.Hide()
         PictureBox5.Height = PictureBox5.Height + 3
         If PictureBox5.Height > 513 Then
-            PictureBox5.Height = "513"
+            PictureBox5.Height = 513
             Button8.Show()
             Timer1.Stop()
         End If
